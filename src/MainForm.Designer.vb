@@ -1,0 +1,49 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class MainForm
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.SettingsTree = New System.Windows.Forms.TreeView()
+        Me.SuspendLayout()
+        '
+        'SettingsTree
+        '
+        Me.SettingsTree.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.SettingsTree.Location = New System.Drawing.Point(0, 0)
+        Me.SettingsTree.Name = "SettingsTree"
+        Me.SettingsTree.Size = New System.Drawing.Size(484, 461)
+        Me.SettingsTree.TabIndex = 0
+        '
+        'MainForm
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(484, 461)
+        Me.Controls.Add(Me.SettingsTree)
+        Me.Name = "MainForm"
+        Me.Text = "Settings"
+        Me.ResumeLayout(False)
+
+    End Sub
+    Friend WithEvents SettingsTree As System.Windows.Forms.TreeView
+
+End Class
